@@ -3,6 +3,18 @@ Option Explicit On
 Partial Public Class FrmH1210SA
     Inherits System.Windows.Forms.Form
 
+    'ファンクションキー番号
+    Private Const F店舗 As Integer = 10
+    Private Const F検索 As Integer = 11
+    Private Const F実行 As Integer = 12
+    Private Const F担当 As Integer = 13
+    Private Const F明細変更 As Integer = 14
+    Private Const F設定 As Integer = 16
+    Private Const F店ｺﾋﾟｰ As Integer = 19
+    Private Const F店削除 As Integer = 20
+    Private Const F変更履歴 As Integer = 22
+    Private Const F商品参照 As Integer = 23
+
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart3()
         '

@@ -1,0 +1,48 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+Public Class FrmH1210SATests
+
+    Private Shared Function Find(Of T As Control)(parent As Control, name As String) As T
+        Dim found = parent.Controls.Find(name, True)
+        Assert.Single(found)
+        Return Assert.IsAssignableFrom(Of T)(found(0))
+    End Function
+
+    <Fact>
+    Public Sub 画面はキー枠とパネルと六つのタブを持つ()
+        Using frm As New H1210SA.FrmH1210SA()
+            Dim key = Find(Of GroupBox)(frm, "FrmKey")
+            Find(Of NnsTextBox.NnsTextBox)(key, "txt店舗")
+            Find(Of NnsTextBox.NnsTextBox)(key, "txt商品")
+            Find(Of cntHaedPanel.cntHeadPanel)(frm, "CntHP")
+            Find(Of cntFkeyPanel.cntFkeyPanel)(frm, "CntFP")
+
+            Dim tab = Find(Of TabControl)(frm, "Tab商品")
+            Assert.Equal({"メイン", "価格設定", "発注", "セット物", "その他", "顧客売価"},
+                         tab.TabPages.Cast(Of TabPage).Select(Function(p) p.Text).ToArray())
+            Find(Of NnsTextBox.NnsTextBox)(tab.TabPages(0), "txt部門")
+            Find(Of NnsTextBox.NnsTextBox)(tab.TabPages(1), "txt税抜原価3_1")
+            Find(Of NnsTextBox.NnsTextBox)(tab.TabPages(2), "txt前回発注日")
+            Dim multiRow = Find(Of GrapeCity.Win.MultiRow.GcMultiRow)(tab.TabPages(3), "Mrsセット物一覧")
+            Assert.IsType(Of H1210SA.Template1)(multiRow.Template)
+            Find(Of NnsTextBox.NnsTextBox)(tab.TabPages(4), "txt商品名その他")
+            Find(Of NnsTextBox.NnsTextBox)(tab.TabPages(5), "txt顧客売価1")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub メインの入力順と金額欄の範囲はファンクションキー番号どおり()
+        Using frm As New H1210SA.FrmH1210SA()
+            Dim names = {"txtサブ商品", "txt商品名", "txtカナ", "txtクラス", "txt部門", "txtメーカー", "txt定価",
+                         "txt税区分売上", "txt税区分仕入", "txt委託区分", "txtセット物区分", "txtミックスマッチ", "txt棚番号"}
+            Dim main = frm.Controls.Find("tabメイン", True)(0)
+            Assert.Equal(Enumerable.Range(3, 13).ToArray(),
+                         names.Select(Function(n) Find(Of Control)(main, n).TabIndex).ToArray())
+
+            Dim price = Find(Of NnsTextBox.NnsTextBox)(frm, "txt税抜原価1_1")
+            Assert.Equal(999999999.99D, price.NnsMaxValue)
+            Assert.Equal(11, CInt(price.NnsMaxByte))
+        End Using
+    End Sub
+End Class
