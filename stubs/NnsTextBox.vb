@@ -1,8 +1,8 @@
 ' 代替: 外部ライブラリ NnsTextBox (入力チェック付きテキストボックス NnsTextBox) の入手できないコントロールの代わり。
-' デザイナが設定する Nns プロパティと列挙型だけを持つ。
+' デザイナが設定する Nns プロパティと列挙型を持ち、その値どおりに入力を規制する。
 Namespace NnsTextBox
     Public Class NnsTextBox
-        Inherits System.Windows.Forms.TextBox
+        Inherits TextBox
 
         Public Enum CHAR_MODE
             All
@@ -63,5 +63,57 @@ Namespace NnsTextBox
         Public Property NnsOnlyChar As String = ""
         Public Property NnsSelAll As Boolean
         Public Property Nnsﾏｲﾅｽ As Boolean
+
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            MyBase.OnEnter(e)
+            If NnsSelAll Then SelectAll()
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If NnsNextFocus AndAlso e.KeyCode = Keys.Enter Then
+                e.SuppressKeyPress = True
+                FindForm().SelectNextControl(Me, True, True, True, True)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            If NnsOnlyChar <> "" AndAlso Not Char.IsControl(e.KeyChar) AndAlso NnsOnlyChar.IndexOf(e.KeyChar) < 0 Then e.Handled = True
+            MyBase.OnKeyPress(e)
+        End Sub
+
+        Protected Overrides Sub OnValidating(e As System.ComponentModel.CancelEventArgs)
+            If NnsExitCheck AndAlso Not CheckEntry() Then
+                MessageBox.Show(NnsMsg)
+                e.Cancel = True
+            End If
+            MyBase.OnValidating(e)
+        End Sub
+
+        ' 入力が規則どおりなら NnsFormat で表示を整えて True を返す
+        Private Function CheckEntry() As Boolean
+            If Text.Trim() = "" OrElse Text = NnsDefault Then
+                Text = NnsDefault
+                Return True
+            End If
+            If NnsFormat = "0000/00/00" OrElse NnsMaxValue > 0 Then
+                ' 書式が表示する区切り文字を除いて数値として読む
+                Dim digits = Text.Trim()
+                For Each separator In NnsFormat.Replace("#", "").Replace("0", "").Replace(".", "")
+                    digits = digits.Replace(separator, "")
+                Next
+                Dim value As Decimal
+                If Not Decimal.TryParse(digits, NumberStyles.AllowLeadingSign Or NumberStyles.AllowDecimalPoint, CultureInfo.InvariantCulture, value) Then Return False
+                If NnsFormat = "0000/00/00" Then
+                    If Not Date.TryParseExact(digits, "yyyyMMdd", CultureInfo.InvariantCulture, DateTimeStyles.None, Nothing) Then Return False
+                ElseIf value < NnsMinValue OrElse value > NnsMaxValue OrElse Decimal.Round(value, NnsDecimal) <> value Then
+                    Return False
+                End If
+                If NnsFormat <> "" Then Text = value.ToString(NnsFormat, CultureInfo.InvariantCulture)
+                Return True
+            End If
+            ' 文字列は全角を 2 バイトと数える
+            Return Text.Sum(Function(c) If(AscW(c) < &H80 OrElse (AscW(c) >= &HFF61 AndAlso AscW(c) <= &HFF9F), 1, 2)) <= NnsMaxByte
+        End Function
     End Class
 End Namespace

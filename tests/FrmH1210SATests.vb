@@ -1,12 +1,30 @@
-Imports System.Windows.Forms
-Imports Xunit
-
 Public Class FrmH1210SATests
 
     Private Shared Function Find(Of T As Control)(parent As Control, name As String) As T
         Dim found = parent.Controls.Find(name, True)
         Assert.Single(found)
         Return Assert.IsAssignableFrom(Of T)(found(0))
+    End Function
+
+    ' 欄に入力して次の欄へ移る。出たメッセージボックスは閉じ、その文字列を返す (出なければ Nothing)
+    Private Shared Function EnterAndLeave(frm As Form, field As NnsTextBox.NnsTextBox, text As String) As String
+        Dim shown As String = Nothing
+        Using closer As New Timer With {.Interval = 100}
+            AddHandler closer.Tick,
+                Sub()
+                    For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot frm).ToArray()
+                        shown = String.Join(vbLf, box.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                                            Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(box))))
+                        box.Close()
+                    Next
+                End Sub
+            closer.Start()
+            field.Focus()
+            field.Text = text
+            frm.SelectNextControl(field, True, True, True, True)
+            Application.DoEvents()
+        End Using
+        Return shown
     End Function
 
     <Fact>
@@ -43,6 +61,36 @@ Public Class FrmH1210SATests
             Dim price = Find(Of NnsTextBox.NnsTextBox)(frm, "txt税抜原価1_1")
             Assert.Equal(999999999.99D, price.NnsMaxValue)
             Assert.Equal(11, CInt(price.NnsMaxByte))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 入力欄は離れるときに範囲と書式を確かめる()
+        Using frm As New H1210SA.FrmH1210SA()
+            frm.Show()
+            Application.DoEvents()
+
+            Dim dept = Find(Of NnsTextBox.NnsTextBox)(frm, "txt部門")
+            Assert.Contains("入力は 0-9999 です。", EnterAndLeave(frm, dept, "10000"))
+            Assert.Same(dept, frm.ActiveControl)
+            Assert.Null(EnterAndLeave(frm, dept, "12"))
+            Assert.NotSame(dept, frm.ActiveControl)
+
+            Dim cost = Find(Of NnsTextBox.NnsTextBox)(frm, "txt税抜原価1_1")
+            Assert.Null(EnterAndLeave(frm, cost, "1234.5"))
+            Assert.Equal("1,234.50", cost.Text)
+            Assert.Null(EnterAndLeave(frm, cost, ""))
+            Assert.Equal("0", cost.Text)
+
+            Find(Of TabControl)(frm, "Tab商品").SelectedIndex = 2
+            Dim ordered = Find(Of NnsTextBox.NnsTextBox)(frm, "txt前回発注日")
+            Assert.Contains("入力は　日付 です。", EnterAndLeave(frm, ordered, "20261301"))
+            Assert.Null(EnterAndLeave(frm, ordered, "20261215"))
+            Assert.Equal("2026/12/15", ordered.Text)
+
+            Find(Of TabControl)(frm, "Tab商品").SelectedIndex = 0
+            Dim name = Find(Of NnsTextBox.NnsTextBox)(frm, "txt商品名")
+            Assert.Contains("入力は半角50文字以内です。", EnterAndLeave(frm, name, New String("あ"c, 26)))
         End Using
     End Sub
 End Class
