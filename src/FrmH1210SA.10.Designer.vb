@@ -751,7 +751,7 @@ Partial Class FrmH1210SA
         'PicImage
         '
         Me.PicImage.BackColor = System.Drawing.Color.Transparent
-        Me.PicImage.Location = New System.Drawing.Point(926, F実行)
+        Me.PicImage.Location = New System.Drawing.Point(926, 12)
         Me.PicImage.Name = "PicImage"
         Me.PicImage.Size = New System.Drawing.Size(68, 80)
         Me.PicImage.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom

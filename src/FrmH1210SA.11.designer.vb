@@ -15,7 +15,7 @@ Partial Class FrmH1210SA
         Me.chkUseLabel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.chkUseLabel.Location = New System.Drawing.Point(230, 68)
         Me.chkUseLabel.Name = "chkUseLabel"
-        Me.chkUseLabel.Size = New System.Drawing.Size(194, F店ｺﾋﾟｰ)
+        Me.chkUseLabel.Size = New System.Drawing.Size(194, 19)
         Me.chkUseLabel.TabIndex = 59
         Me.chkUseLabel.TabStop = False
         Me.chkUseLabel.Text = "実行後にラベルを印刷する"
@@ -71,7 +71,7 @@ Partial Class FrmH1210SA
         Me.lblCopyTenpo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblCopyTenpo.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblCopyTenpo.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblCopyTenpo.Location = New System.Drawing.Point(570, F担当)
+        Me.lblCopyTenpo.Location = New System.Drawing.Point(570, 13)
         Me.lblCopyTenpo.Name = "lblCopyTenpo"
         Me.lblCopyTenpo.Size = New System.Drawing.Size(280, 22)
         Me.lblCopyTenpo.TabIndex = 58
@@ -242,7 +242,7 @@ Partial Class FrmH1210SA
         '
         Me.lbl商品.BackColor = System.Drawing.Color.Transparent
         Me.lbl商品.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl商品.Location = New System.Drawing.Point(F実行, 35)
+        Me.lbl商品.Location = New System.Drawing.Point(12, 35)
         Me.lbl商品.Name = "lbl商品"
         Me.lbl商品.Size = New System.Drawing.Size(100, 22)
         Me.lbl商品.TabIndex = 47
@@ -291,7 +291,7 @@ Partial Class FrmH1210SA
         '
         Me.lbl店舗.BackColor = System.Drawing.Color.Transparent
         Me.lbl店舗.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl店舗.Location = New System.Drawing.Point(F店舗, 8)
+        Me.lbl店舗.Location = New System.Drawing.Point(10, 8)
         Me.lbl店舗.Name = "lbl店舗"
         Me.lbl店舗.Size = New System.Drawing.Size(100, 22)
         Me.lbl店舗.TabIndex = 51

@@ -104,7 +104,7 @@ Partial Class FrmH1210SA
         Me.txt仕入単品CD3_0.NnsErrValue = False
         Me.txt仕入単品CD3_0.NnsExitCheck = True
         Me.txt仕入単品CD3_0.NnsFormat = ""
-        Me.txt仕入単品CD3_0.NnsMaxByte = F担当
+        Me.txt仕入単品CD3_0.NnsMaxByte = 13
         Me.txt仕入単品CD3_0.NnsMaxValue = CType(99999999999999, Long)
         Me.txt仕入単品CD3_0.NnsMinValue = CType(0, Long)
         Me.txt仕入単品CD3_0.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.入力0から
@@ -133,7 +133,7 @@ Partial Class FrmH1210SA
         Me.txt仕入単品CD2_0.NnsErrValue = False
         Me.txt仕入単品CD2_0.NnsExitCheck = True
         Me.txt仕入単品CD2_0.NnsFormat = ""
-        Me.txt仕入単品CD2_0.NnsMaxByte = F担当
+        Me.txt仕入単品CD2_0.NnsMaxByte = 13
         Me.txt仕入単品CD2_0.NnsMaxValue = CType(99999999999999, Long)
         Me.txt仕入単品CD2_0.NnsMinValue = CType(0, Long)
         Me.txt仕入単品CD2_0.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.入力0から
@@ -290,8 +290,8 @@ Partial Class FrmH1210SA
         Me.txt税抜原単価1_0.NnsErrValue = False
         Me.txt税抜原単価1_0.NnsExitCheck = True
         Me.txt税抜原単価1_0.NnsFormat = "#,##0.00"
-        Me.txt税抜原単価1_0.NnsMaxByte = F検索
-        Me.txt税抜原単価1_0.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt税抜原単価1_0.NnsMaxByte = 11
+        Me.txt税抜原単価1_0.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt税抜原単価1_0.NnsMinValue = CType(0, Long)
         Me.txt税抜原単価1_0.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.入力0から
         Me.txt税抜原単価1_0.NnsMsg = "入力は 0-999999999.99 です。"
@@ -319,8 +319,8 @@ Partial Class FrmH1210SA
         Me.txt税込原単価1_0.NnsErrValue = False
         Me.txt税込原単価1_0.NnsExitCheck = True
         Me.txt税込原単価1_0.NnsFormat = "#,##0.00"
-        Me.txt税込原単価1_0.NnsMaxByte = F検索
-        Me.txt税込原単価1_0.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt税込原単価1_0.NnsMaxByte = 11
+        Me.txt税込原単価1_0.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt税込原単価1_0.NnsMinValue = CType(0, Long)
         Me.txt税込原単価1_0.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.入力0から
         Me.txt税込原単価1_0.NnsMsg = "入力は 0-999999999.99 です。"

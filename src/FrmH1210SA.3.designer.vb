@@ -259,7 +259,7 @@ Partial Class FrmH1210SA
         Me.txtOpen1.NnsErrValue = False
         Me.txtOpen1.NnsExitCheck = True
         Me.txtOpen1.NnsFormat = ""
-        Me.txtOpen1.NnsMaxByte = F店舗
+        Me.txtOpen1.NnsMaxByte = 10
         Me.txtOpen1.NnsMaxValue = New Decimal(New Integer() {999999999, 0, 0, 0})
         Me.txtOpen1.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtOpen1.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.ZENKAKU
@@ -389,7 +389,7 @@ Partial Class FrmH1210SA
         Me.txt担当者.NnsSelAll = True
         Me.txt担当者.Nnsﾏｲﾅｽ = False
         Me.txt担当者.Size = New System.Drawing.Size(46, 22)
-        Me.txt担当者.TabIndex = F変更履歴
+        Me.txt担当者.TabIndex = 22
         Me.txt担当者.Tag = "26"
         Me.txt担当者.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -547,7 +547,7 @@ Partial Class FrmH1210SA
         Me.txtセット物区分.NnsSelAll = True
         Me.txtセット物区分.Nnsﾏｲﾅｽ = False
         Me.txtセット物区分.Size = New System.Drawing.Size(14, 22)
-        Me.txtセット物区分.TabIndex = F担当
+        Me.txtセット物区分.TabIndex = 13
         Me.txtセット物区分.Tag = "18"
         Me.txtセット物区分.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -576,7 +576,7 @@ Partial Class FrmH1210SA
         Me.txt委託区分.NnsSelAll = True
         Me.txt委託区分.Nnsﾏｲﾅｽ = False
         Me.txt委託区分.Size = New System.Drawing.Size(14, 22)
-        Me.txt委託区分.TabIndex = F実行
+        Me.txt委託区分.TabIndex = 12
         Me.txt委託区分.Tag = "17"
         Me.txt委託区分.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -605,7 +605,7 @@ Partial Class FrmH1210SA
         Me.txt税区分仕入.NnsSelAll = True
         Me.txt税区分仕入.Nnsﾏｲﾅｽ = False
         Me.txt税区分仕入.Size = New System.Drawing.Size(14, 22)
-        Me.txt税区分仕入.TabIndex = F検索
+        Me.txt税区分仕入.TabIndex = 11
         Me.txt税区分仕入.Tag = "16"
         Me.txt税区分仕入.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -634,7 +634,7 @@ Partial Class FrmH1210SA
         Me.txt税区分売上.NnsSelAll = True
         Me.txt税区分売上.Nnsﾏｲﾅｽ = False
         Me.txt税区分売上.Size = New System.Drawing.Size(14, 22)
-        Me.txt税区分売上.TabIndex = F店舗
+        Me.txt税区分売上.TabIndex = 10
         Me.txt税区分売上.Tag = "15"
         Me.txt税区分売上.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
@@ -674,8 +674,8 @@ Partial Class FrmH1210SA
         Me.txt移動平均原価.NnsErrValue = False
         Me.txt移動平均原価.NnsExitCheck = True
         Me.txt移動平均原価.NnsFormat = "#,##0.00"
-        Me.txt移動平均原価.NnsMaxByte = F検索
-        Me.txt移動平均原価.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt移動平均原価.NnsMaxByte = 11
+        Me.txt移動平均原価.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt移動平均原価.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt移動平均原価.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.TENKEY
         Me.txt移動平均原価.NnsMsg = "入力は 0-999999999.99 です。"

@@ -93,8 +93,8 @@ Partial Class FrmH1210SA
         Me.txtサブ商品.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtサブ商品.HideSelection = False
         Me.txtサブ商品.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txtサブ商品.Location = New System.Drawing.Point(171, Me.F店舗)
-        Me.txtサブ商品.MaxLength = Me.F担当
+        Me.txtサブ商品.Location = New System.Drawing.Point(171, 10)
+        Me.txtサブ商品.MaxLength = 13
         Me.txtサブ商品.Name = "txtサブ商品"
         Me.txtサブ商品.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.全角禁止
         Me.txtサブ商品.NnsDecimal = 0
@@ -124,7 +124,7 @@ Partial Class FrmH1210SA
         Me.lbl移動平均原価.Location = New System.Drawing.Point(737, 260)
         Me.lbl移動平均原価.Name = "lbl移動平均原価"
         Me.lbl移動平均原価.Size = New System.Drawing.Size(130, 22)
-        Me.lbl移動平均原価.TabIndex = Me.F実行
+        Me.lbl移動平均原価.TabIndex = 12
         Me.lbl移動平均原価.Text = "移動平均原価:"
         Me.lbl移動平均原価.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -136,7 +136,7 @@ Partial Class FrmH1210SA
         Me.lbl棚番号.Location = New System.Drawing.Point(440, 160)
         Me.lbl棚番号.Name = "lbl棚番号"
         Me.lbl棚番号.Size = New System.Drawing.Size(130, 22)
-        Me.lbl棚番号.TabIndex = Me.F担当
+        Me.lbl棚番号.TabIndex = 13
         Me.lbl棚番号.Text = "棚番号:"
         Me.lbl棚番号.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -160,7 +160,7 @@ Partial Class FrmH1210SA
         Me.lblセット物区分.Location = New System.Drawing.Point(440, 135)
         Me.lblセット物区分.Name = "lblセット物区分"
         Me.lblセット物区分.Size = New System.Drawing.Size(130, 22)
-        Me.lblセット物区分.TabIndex = Me.F検索
+        Me.lblセット物区分.TabIndex = 11
         Me.lblセット物区分.Text = "ｾｯﾄ区分:"
         Me.lblセット物区分.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -196,7 +196,7 @@ Partial Class FrmH1210SA
         Me.lbl税区分売上.Location = New System.Drawing.Point(440, 85)
         Me.lbl税区分売上.Name = "lbl税区分売上"
         Me.lbl税区分売上.Size = New System.Drawing.Size(130, 22)
-        Me.lbl税区分売上.TabIndex = Me.F店舗
+        Me.lbl税区分売上.TabIndex = 10
         Me.lbl税区分売上.Text = "税区分（売上）:"
         Me.lbl税区分売上.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
@@ -277,7 +277,7 @@ Partial Class FrmH1210SA
         Me.lblサブ商品CD.BackColor = System.Drawing.Color.Transparent
         Me.lblサブ商品CD.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblサブ商品CD.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblサブ商品CD.Location = New System.Drawing.Point(42, Me.F店舗)
+        Me.lblサブ商品CD.Location = New System.Drawing.Point(42, 10)
         Me.lblサブ商品CD.Name = "lblサブ商品CD"
         Me.lblサブ商品CD.Size = New System.Drawing.Size(130, 22)
         Me.lblサブ商品CD.TabIndex = 3
@@ -301,9 +301,9 @@ Partial Class FrmH1210SA
         Me.lblRecipt.AutoSize = True
         Me.lblRecipt.BackColor = System.Drawing.Color.Transparent
         Me.lblRecipt.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblRecipt.Location = New System.Drawing.Point(356, Me.F明細変更)
+        Me.lblRecipt.Location = New System.Drawing.Point(356, 14)
         Me.lblRecipt.Name = "lblRecipt"
-        Me.lblRecipt.Size = New System.Drawing.Size(Me.F商品参照, 15)
+        Me.lblRecipt.Size = New System.Drawing.Size(23, 15)
         Me.lblRecipt.TabIndex = 91
         Me.lblRecipt.Text = "▼"
         Me.lblRecipt.Visible = False
@@ -589,8 +589,8 @@ Partial Class FrmH1210SA
         Me.txt税抜原価3_1.NnsErrValue = False
         Me.txt税抜原価3_1.NnsExitCheck = True
         Me.txt税抜原価3_1.NnsFormat = "#,##0.00"
-        Me.txt税抜原価3_1.NnsMaxByte = Me.F検索
-        Me.txt税抜原価3_1.NnsMaxValue = New Decimal(New Integer() {1215752191, Me.F商品参照, 0, 131072})
+        Me.txt税抜原価3_1.NnsMaxByte = 11
+        Me.txt税抜原価3_1.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt税抜原価3_1.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt税抜原価3_1.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.半角数字
         Me.txt税抜原価3_1.NnsMsg = "入力は 0-999999999.99 です。"
@@ -619,8 +619,8 @@ Partial Class FrmH1210SA
         Me.txt税込原価3_1.NnsErrValue = False
         Me.txt税込原価3_1.NnsExitCheck = True
         Me.txt税込原価3_1.NnsFormat = "#,##0.00"
-        Me.txt税込原価3_1.NnsMaxByte = Me.F検索
-        Me.txt税込原価3_1.NnsMaxValue = New Decimal(New Integer() {1215752191, Me.F商品参照, 0, 131072})
+        Me.txt税込原価3_1.NnsMaxByte = 11
+        Me.txt税込原価3_1.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt税込原価3_1.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt税込原価3_1.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.半角数字
         Me.txt税込原価3_1.NnsMsg = "入力は 0-999999999.99 です。"
@@ -783,7 +783,7 @@ Partial Class FrmH1210SA
         Me.txt税込売価3_1.HideSelection = False
         Me.txt税込売価3_1.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt税込売価3_1.Location = New System.Drawing.Point(367, 259)
-        Me.txt税込売価3_1.MaxLength = Me.F検索
+        Me.txt税込売価3_1.MaxLength = 11
         Me.txt税込売価3_1.Name = "txt税込売価3_1"
         Me.txt税込売価3_1.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.全角禁止
         Me.txt税込売価3_1.NnsDecimal = 0

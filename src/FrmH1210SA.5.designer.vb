@@ -108,7 +108,7 @@ Partial Class FrmH1210SA
         Me.txt税込売価3_2.HideSelection = False
         Me.txt税込売価3_2.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt税込売価3_2.Location = New System.Drawing.Point(367, 281)
-        Me.txt税込売価3_2.MaxLength = F検索
+        Me.txt税込売価3_2.MaxLength = 11
         Me.txt税込売価3_2.Name = "txt税込売価3_2"
         Me.txt税込売価3_2.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.全角ひらがな
         Me.txt税込売価3_2.NnsDecimal = 0
@@ -258,8 +258,8 @@ Partial Class FrmH1210SA
         Me.txt税抜原価2_1.NnsErrValue = False
         Me.txt税抜原価2_1.NnsExitCheck = True
         Me.txt税抜原価2_1.NnsFormat = "#,##0.00"
-        Me.txt税抜原価2_1.NnsMaxByte = F検索
-        Me.txt税抜原価2_1.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt税抜原価2_1.NnsMaxByte = 11
+        Me.txt税抜原価2_1.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt税抜原価2_1.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt税抜原価2_1.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txt税抜原価2_1.NnsMsg = "入力は 0-999999999.99 です。"
@@ -288,8 +288,8 @@ Partial Class FrmH1210SA
         Me.txt税込原価2_1.NnsErrValue = False
         Me.txt税込原価2_1.NnsExitCheck = True
         Me.txt税込原価2_1.NnsFormat = "#,##0.00"
-        Me.txt税込原価2_1.NnsMaxByte = F検索
-        Me.txt税込原価2_1.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt税込原価2_1.NnsMaxByte = 11
+        Me.txt税込原価2_1.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt税込原価2_1.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt税込原価2_1.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数値
         Me.txt税込原価2_1.NnsMsg = "入力は 0-999999999.99 です。"
@@ -452,7 +452,7 @@ Partial Class FrmH1210SA
         Me.txt税込売価2_1.HideSelection = False
         Me.txt税込売価2_1.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt税込売価2_1.Location = New System.Drawing.Point(367, 120)
-        Me.txt税込売価2_1.MaxLength = F検索
+        Me.txt税込売価2_1.MaxLength = 11
         Me.txt税込売価2_1.Name = "txt税込売価2_1"
         Me.txt税込売価2_1.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.全角ひらがな
         Me.txt税込売価2_1.NnsDecimal = 0
@@ -564,7 +564,7 @@ Partial Class FrmH1210SA
         Me.txt税込売価2_2.HideSelection = False
         Me.txt税込売価2_2.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt税込売価2_2.Location = New System.Drawing.Point(367, 142)
-        Me.txt税込売価2_2.MaxLength = F検索
+        Me.txt税込売価2_2.MaxLength = 11
         Me.txt税込売価2_2.Name = "txt税込売価2_2"
         Me.txt税込売価2_2.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.全角ひらがな
         Me.txt税込売価2_2.NnsDecimal = 0
@@ -653,7 +653,7 @@ Partial Class FrmH1210SA
         Me.lbl仕入先名3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl仕入先名3.Location = New System.Drawing.Point(122, 171)
         Me.lbl仕入先名3.Name = "lbl仕入先名3"
-        Me.lbl仕入先名3.Size = New System.Drawing.Size(221, F変更履歴)
+        Me.lbl仕入先名3.Size = New System.Drawing.Size(221, 22)
         Me.lbl仕入先名3.TabIndex = 350
         Me.lbl仕入先名3.Text = "仕入先名称"
         Me.lbl仕入先名3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -665,7 +665,7 @@ Partial Class FrmH1210SA
         Me.lbl仕入先3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl仕入先3.Location = New System.Drawing.Point(28, 171)
         Me.lbl仕入先3.Name = "lbl仕入先3"
-        Me.lbl仕入先3.Size = New System.Drawing.Size(88, F変更履歴)
+        Me.lbl仕入先3.Size = New System.Drawing.Size(88, 22)
         Me.lbl仕入先3.TabIndex = 349
         Me.lbl仕入先3.Text = "仕入先3*"
         Me.lbl仕入先3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

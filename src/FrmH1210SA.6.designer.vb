@@ -60,8 +60,8 @@ Partial Class FrmH1210SA
         Me.txt副仕入単価S.NnsErrValue = False
         Me.txt副仕入単価S.NnsExitCheck = True
         Me.txt副仕入単価S.NnsFormat = "#,##0.00"
-        Me.txt副仕入単価S.NnsMaxByte = F検索
-        Me.txt副仕入単価S.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt副仕入単価S.NnsMaxByte = 11
+        Me.txt副仕入単価S.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt副仕入単価S.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt副仕入単価S.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NnsNumeric
         Me.txt副仕入単価S.NnsMsg = "入力は 0-999999999.99 です。"
@@ -101,8 +101,8 @@ Partial Class FrmH1210SA
         Me.txt副仕入単価.NnsErrValue = False
         Me.txt副仕入単価.NnsExitCheck = True
         Me.txt副仕入単価.NnsFormat = "#,##0.00"
-        Me.txt副仕入単価.NnsMaxByte = F検索
-        Me.txt副仕入単価.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt副仕入単価.NnsMaxByte = 11
+        Me.txt副仕入単価.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt副仕入単価.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt副仕入単価.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NnsNumeric
         Me.txt副仕入単価.NnsMsg = "入力は 0-999999999.99 です。"
@@ -184,8 +184,8 @@ Partial Class FrmH1210SA
         Me.txt副入数.NnsErrValue = False
         Me.txt副入数.NnsExitCheck = True
         Me.txt副入数.NnsFormat = "#,##0.00"
-        Me.txt副入数.NnsMaxByte = F検索
-        Me.txt副入数.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt副入数.NnsMaxByte = 11
+        Me.txt副入数.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt副入数.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt副入数.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NnsNumeric
         Me.txt副入数.NnsMsg = "入力は 0-999999999.99 です。"
@@ -267,8 +267,8 @@ Partial Class FrmH1210SA
         Me.txt主仕入単価S.NnsErrValue = False
         Me.txt主仕入単価S.NnsExitCheck = True
         Me.txt主仕入単価S.NnsFormat = "#,##0.00"
-        Me.txt主仕入単価S.NnsMaxByte = F検索
-        Me.txt主仕入単価S.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt主仕入単価S.NnsMaxByte = 11
+        Me.txt主仕入単価S.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt主仕入単価S.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt主仕入単価S.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NnsNumeric
         Me.txt主仕入単価S.NnsMsg = "入力は 0-999999999.99 です。"
@@ -308,8 +308,8 @@ Partial Class FrmH1210SA
         Me.txt主仕入単価.NnsErrValue = False
         Me.txt主仕入単価.NnsExitCheck = True
         Me.txt主仕入単価.NnsFormat = "#,##0.00"
-        Me.txt主仕入単価.NnsMaxByte = F検索
-        Me.txt主仕入単価.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt主仕入単価.NnsMaxByte = 11
+        Me.txt主仕入単価.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt主仕入単価.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt主仕入単価.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NnsNumeric
         Me.txt主仕入単価.NnsMsg = "入力は 0-999999999.99 です。"
@@ -391,8 +391,8 @@ Partial Class FrmH1210SA
         Me.txt主入数.NnsErrValue = False
         Me.txt主入数.NnsExitCheck = True
         Me.txt主入数.NnsFormat = "#,##0.00"
-        Me.txt主入数.NnsMaxByte = F検索
-        Me.txt主入数.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt主入数.NnsMaxByte = 11
+        Me.txt主入数.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt主入数.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt主入数.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NnsNumeric
         Me.txt主入数.NnsMsg = "入力は 0-999999999.99 です。"
@@ -592,7 +592,7 @@ Partial Class FrmH1210SA
         Me.txt部門名発注.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt部門名発注.HideSelection = False
         Me.txt部門名発注.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-        Me.txt部門名発注.Location = New System.Drawing.Point(635, F設定)
+        Me.txt部門名発注.Location = New System.Drawing.Point(635, 16)
         Me.txt部門名発注.MaxLength = 40
         Me.txt部門名発注.Name = "txt部門名発注"
         Me.txt部門名発注.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NnsCorrect
@@ -622,7 +622,7 @@ Partial Class FrmH1210SA
         Me.txt商品名発注.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt商品名発注.HideSelection = False
         Me.txt商品名発注.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-        Me.txt商品名発注.Location = New System.Drawing.Point(199, F設定)
+        Me.txt商品名発注.Location = New System.Drawing.Point(199, 16)
         Me.txt商品名発注.MaxLength = 40
         Me.txt商品名発注.Name = "txt商品名発注"
         Me.txt商品名発注.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NnsCorrect
@@ -651,7 +651,7 @@ Partial Class FrmH1210SA
         Me.txt前回発注日.HideSelection = False
         Me.txt前回発注日.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt前回発注日.Location = New System.Drawing.Point(229, 245)
-        Me.txt前回発注日.MaxLength = F店舗
+        Me.txt前回発注日.MaxLength = 10
         Me.txt前回発注日.Name = "txt前回発注日"
         Me.txt前回発注日.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NnsCorrect
         Me.txt前回発注日.NnsDecimal = 0
@@ -691,7 +691,7 @@ Partial Class FrmH1210SA
         Me.txt発注停止日.HideSelection = False
         Me.txt発注停止日.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt発注停止日.Location = New System.Drawing.Point(229, 220)
-        Me.txt発注停止日.MaxLength = F店舗
+        Me.txt発注停止日.MaxLength = 10
         Me.txt発注停止日.Name = "txt発注停止日"
         Me.txt発注停止日.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NnsCorrect
         Me.txt発注停止日.NnsDecimal = 0
@@ -720,7 +720,7 @@ Partial Class FrmH1210SA
         Me.txt適正在庫.HideSelection = False
         Me.txt適正在庫.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt適正在庫.Location = New System.Drawing.Point(229, 145)
-        Me.txt適正在庫.MaxLength = F店舗
+        Me.txt適正在庫.MaxLength = 10
         Me.txt適正在庫.Name = "txt適正在庫"
         Me.txt適正在庫.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NnsCorrect
         Me.txt適正在庫.NnsDecimal = 2
@@ -749,7 +749,7 @@ Partial Class FrmH1210SA
         Me.txt発注単位数.HideSelection = False
         Me.txt発注単位数.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt発注単位数.Location = New System.Drawing.Point(229, 120)
-        Me.txt発注単位数.MaxLength = F店舗
+        Me.txt発注単位数.MaxLength = 10
         Me.txt発注単位数.Name = "txt発注単位数"
         Me.txt発注単位数.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NnsCorrect
         Me.txt発注単位数.NnsDecimal = 2

@@ -148,7 +148,7 @@ Partial Class FrmH1210SA
         Me.lbl部門名発注.BackColor = System.Drawing.Color.Transparent
         Me.lbl部門名発注.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl部門名発注.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl部門名発注.Location = New System.Drawing.Point(477, F設定)
+        Me.lbl部門名発注.Location = New System.Drawing.Point(477, 16)
         Me.lbl部門名発注.Name = "lbl部門名発注"
         Me.lbl部門名発注.Size = New System.Drawing.Size(152, 22)
         Me.lbl部門名発注.TabIndex = 56
@@ -160,7 +160,7 @@ Partial Class FrmH1210SA
         Me.lbl商品名発注.BackColor = System.Drawing.Color.Transparent
         Me.lbl商品名発注.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl商品名発注.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl商品名発注.Location = New System.Drawing.Point(41, F設定)
+        Me.lbl商品名発注.Location = New System.Drawing.Point(41, 16)
         Me.lbl商品名発注.Name = "lbl商品名発注"
         Me.lbl商品名発注.Size = New System.Drawing.Size(152, 22)
         Me.lbl商品名発注.TabIndex = 0
@@ -204,7 +204,7 @@ Partial Class FrmH1210SA
         Me.txt数量計.HideSelection = False
         Me.txt数量計.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt数量計.Location = New System.Drawing.Point(520, 328)
-        Me.txt数量計.MaxLength = F設定
+        Me.txt数量計.MaxLength = 16
         Me.txt数量計.Name = "txt数量計"
         Me.txt数量計.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NO_IME
         Me.txt数量計.NnsDecimal = 0
@@ -212,7 +212,7 @@ Partial Class FrmH1210SA
         Me.txt数量計.NnsErrValue = False
         Me.txt数量計.NnsExitCheck = True
         Me.txt数量計.NnsFormat = "\\#,##0"
-        Me.txt数量計.NnsMaxByte = F実行
+        Me.txt数量計.NnsMaxByte = 12
         Me.txt数量計.NnsMaxValue = New Decimal(New Integer() {-727379969, 232, 0, 131072})
         Me.txt数量計.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt数量計.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NUMBER_MODE
@@ -237,7 +237,7 @@ Partial Class FrmH1210SA
         Me.lbl売価差.ForeColor = System.Drawing.Color.Red
         Me.lbl売価差.Location = New System.Drawing.Point(752, 352)
         Me.lbl売価差.Name = "lbl売価差"
-        Me.lbl売価差.Size = New System.Drawing.Size(138, F店削除)
+        Me.lbl売価差.Size = New System.Drawing.Size(138, 20)
         Me.lbl売価差.TabIndex = 88
         Me.lbl売価差.Text = "12345"
         Me.lbl売価差.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -251,7 +251,7 @@ Partial Class FrmH1210SA
         Me.lbl原価差.ForeColor = System.Drawing.Color.Red
         Me.lbl原価差.Location = New System.Drawing.Point(616, 352)
         Me.lbl原価差.Name = "lbl原価差"
-        Me.lbl原価差.Size = New System.Drawing.Size(138, F店削除)
+        Me.lbl原価差.Size = New System.Drawing.Size(138, 20)
         Me.lbl原価差.TabIndex = 87
         Me.lbl原価差.Text = "12345"
         Me.lbl原価差.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -286,7 +286,7 @@ Partial Class FrmH1210SA
         Me.txt売価計.HideSelection = False
         Me.txt売価計.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt売価計.Location = New System.Drawing.Point(752, 328)
-        Me.txt売価計.MaxLength = F設定
+        Me.txt売価計.MaxLength = 16
         Me.txt売価計.Name = "txt売価計"
         Me.txt売価計.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NO_IME
         Me.txt売価計.NnsDecimal = 0
@@ -294,7 +294,7 @@ Partial Class FrmH1210SA
         Me.txt売価計.NnsErrValue = False
         Me.txt売価計.NnsExitCheck = True
         Me.txt売価計.NnsFormat = "#,###,###,##0"
-        Me.txt売価計.NnsMaxByte = F店舗
+        Me.txt売価計.NnsMaxByte = 10
         Me.txt売価計.NnsMaxValue = New Decimal(New Integer() {1410065407, 2, 0, 0})
         Me.txt売価計.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt売価計.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NUMBER_MODE
@@ -319,7 +319,7 @@ Partial Class FrmH1210SA
         Me.txt原価計.HideSelection = False
         Me.txt原価計.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt原価計.Location = New System.Drawing.Point(616, 328)
-        Me.txt原価計.MaxLength = F設定
+        Me.txt原価計.MaxLength = 16
         Me.txt原価計.Name = "txt原価計"
         Me.txt原価計.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NO_IME
         Me.txt原価計.NnsDecimal = 0
@@ -327,7 +327,7 @@ Partial Class FrmH1210SA
         Me.txt原価計.NnsErrValue = False
         Me.txt原価計.NnsExitCheck = True
         Me.txt原価計.NnsFormat = "\\#,###,###,##0.00"
-        Me.txt原価計.NnsMaxByte = F実行
+        Me.txt原価計.NnsMaxByte = 12
         Me.txt原価計.NnsMaxValue = New Decimal(New Integer() {-727379969, 232, 0, 131072})
         Me.txt原価計.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt原価計.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NUMBER_MODE
@@ -350,7 +350,7 @@ Partial Class FrmH1210SA
         Me.Label3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.Label3.Location = New System.Drawing.Point(616, 8)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(268, F店削除)
+        Me.Label3.Size = New System.Drawing.Size(268, 20)
         Me.Label3.TabIndex = 80
         Me.Label3.Text = "セット後の商品の原価・売価"
         '
@@ -362,7 +362,7 @@ Partial Class FrmH1210SA
         Me.lbl商品売価.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.lbl商品売価.Location = New System.Drawing.Point(752, 28)
         Me.lbl商品売価.Name = "lbl商品売価"
-        Me.lbl商品売価.Size = New System.Drawing.Size(136, F店削除)
+        Me.lbl商品売価.Size = New System.Drawing.Size(136, 20)
         Me.lbl商品売価.TabIndex = 79
         Me.lbl商品売価.Text = "0"
         Me.lbl商品売価.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -388,7 +388,7 @@ Partial Class FrmH1210SA
         Me.lbl商品原価.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.lbl商品原価.Location = New System.Drawing.Point(616, 28)
         Me.lbl商品原価.Name = "lbl商品原価"
-        Me.lbl商品原価.Size = New System.Drawing.Size(136, F店削除)
+        Me.lbl商品原価.Size = New System.Drawing.Size(136, 20)
         Me.lbl商品原価.TabIndex = 78
         Me.lbl商品原価.Text = "0"
         Me.lbl商品原価.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -799,7 +799,7 @@ Partial Class FrmH1210SA
         Me.txtサイズ.HideSelection = False
         Me.txtサイズ.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txtサイズ.Location = New System.Drawing.Point(178, 255)
-        Me.txtサイズ.MaxLength = F店舗
+        Me.txtサイズ.MaxLength = 10
         Me.txtサイズ.Name = "txtサイズ"
         Me.txtサイズ.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NO_IME
         Me.txtサイズ.NnsDecimal = 0

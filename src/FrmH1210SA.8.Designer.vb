@@ -12,7 +12,7 @@ Partial Class FrmH1210SA
         Me.txtサイズ.NnsErrValue = False
         Me.txtサイズ.NnsExitCheck = True
         Me.txtサイズ.NnsFormat = ""
-        Me.txtサイズ.NnsMaxByte = F店舗
+        Me.txtサイズ.NnsMaxByte = 10
         Me.txtサイズ.NnsMaxValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtサイズ.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtサイズ.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.F_Any
@@ -32,7 +32,7 @@ Partial Class FrmH1210SA
         Me.txtカラー.HideSelection = False
         Me.txtカラー.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txtカラー.Location = New System.Drawing.Point(178, 233)
-        Me.txtカラー.MaxLength = F店舗
+        Me.txtカラー.MaxLength = 10
         Me.txtカラー.Name = "txtカラー"
         Me.txtカラー.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.NO_CHAR
         Me.txtカラー.NnsDecimal = 0
@@ -40,7 +40,7 @@ Partial Class FrmH1210SA
         Me.txtカラー.NnsErrValue = False
         Me.txtカラー.NnsExitCheck = True
         Me.txtカラー.NnsFormat = ""
-        Me.txtカラー.NnsMaxByte = F店舗
+        Me.txtカラー.NnsMaxByte = 10
         Me.txtカラー.NnsMaxValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtカラー.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txtカラー.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.F_Any
@@ -309,7 +309,7 @@ Partial Class FrmH1210SA
         Me.txt単位.NnsOnlyChar = ""
         Me.txt単位.NnsSelAll = True
         Me.txt単位.Nnsﾏｲﾅｽ = False
-        Me.txt単位.Size = New System.Drawing.Size(F変更履歴, 22)
+        Me.txt単位.Size = New System.Drawing.Size(22, 22)
         Me.txt単位.TabIndex = 115
         Me.txt単位.Tag = "25"
         Me.txt単位.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -329,8 +329,8 @@ Partial Class FrmH1210SA
         Me.txt入り数.NnsErrValue = False
         Me.txt入り数.NnsExitCheck = True
         Me.txt入り数.NnsFormat = "#,##0.00"
-        Me.txt入り数.NnsMaxByte = F検索
-        Me.txt入り数.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt入り数.NnsMaxByte = 11
+        Me.txt入り数.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt入り数.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt入り数.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.F_Integer
         Me.txt入り数.NnsMsg = "入力は 0-999999999.99 です。"
@@ -425,7 +425,7 @@ Partial Class FrmH1210SA
         Me.txt酒級.NnsOnlyChar = ""
         Me.txt酒級.NnsSelAll = True
         Me.txt酒級.Nnsﾏｲﾅｽ = False
-        Me.txt酒級.Size = New System.Drawing.Size(F変更履歴, 22)
+        Me.txt酒級.Size = New System.Drawing.Size(22, 22)
         Me.txt酒級.TabIndex = 107
         Me.txt酒級.Tag = "21"
         Me.txt酒級.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -505,7 +505,7 @@ Partial Class FrmH1210SA
         Me.txt締切日.NnsErrValue = False
         Me.txt締切日.NnsExitCheck = True
         Me.txt締切日.NnsFormat = "0000/00/00"
-        Me.txt締切日.NnsMaxByte = F店舗
+        Me.txt締切日.NnsMaxByte = 10
         Me.txt締切日.NnsMaxValue = New Decimal(New Integer() {9999999, 0, 0, 0})
         Me.txt締切日.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt締切日.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.F_Date
@@ -546,7 +546,7 @@ Partial Class FrmH1210SA
         Me.txt発売日.NnsErrValue = False
         Me.txt発売日.NnsExitCheck = True
         Me.txt発売日.NnsFormat = "0000/00/00"
-        Me.txt発売日.NnsMaxByte = F店舗
+        Me.txt発売日.NnsMaxByte = 10
         Me.txt発売日.NnsMaxValue = New Decimal(New Integer() {9999999, 0, 0, 0})
         Me.txt発売日.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt発売日.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.F_Date
@@ -587,7 +587,7 @@ Partial Class FrmH1210SA
         Me.txt決済日付.NnsErrValue = False
         Me.txt決済日付.NnsExitCheck = True
         Me.txt決済日付.NnsFormat = "0000/00/00"
-        Me.txt決済日付.NnsMaxByte = F店舗
+        Me.txt決済日付.NnsMaxByte = 10
         Me.txt決済日付.NnsMaxValue = New Decimal(New Integer() {9999999, 0, 0, 0})
         Me.txt決済日付.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt決済日付.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.F_Date
@@ -640,7 +640,7 @@ Partial Class FrmH1210SA
         Me.txt最終仕入.NnsErrValue = False
         Me.txt最終仕入.NnsExitCheck = True
         Me.txt最終仕入.NnsFormat = "0000/00/00"
-        Me.txt最終仕入.NnsMaxByte = F店舗
+        Me.txt最終仕入.NnsMaxByte = 10
         Me.txt最終仕入.NnsMaxValue = New Decimal(New Integer() {9999999, 0, 0, 0})
         Me.txt最終仕入.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt最終仕入.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.F_Date
@@ -681,7 +681,7 @@ Partial Class FrmH1210SA
         Me.txt最初仕入.NnsErrValue = False
         Me.txt最初仕入.NnsExitCheck = True
         Me.txt最初仕入.NnsFormat = "0000/00/00"
-        Me.txt最初仕入.NnsMaxByte = F店舗
+        Me.txt最初仕入.NnsMaxByte = 10
         Me.txt最初仕入.NnsMaxValue = New Decimal(New Integer() {9999999, 0, 0, 0})
         Me.txt最初仕入.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt最初仕入.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.F_Date

@@ -353,7 +353,7 @@ Partial Class FrmH1210SA
         Me.txt部門名その他.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt部門名その他.HideSelection = False
         Me.txt部門名その他.ImeMode = System.Windows.Forms.ImeMode.Hiragana
-        Me.txt部門名その他.Location = New System.Drawing.Point(649, F設定)
+        Me.txt部門名その他.Location = New System.Drawing.Point(649, 16)
         Me.txt部門名その他.MaxLength = 40
         Me.txt部門名その他.Name = "txt部門名その他"
         Me.txt部門名その他.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.All
@@ -433,8 +433,8 @@ Partial Class FrmH1210SA
         Me.txt顧客販売単価3.NnsErrValue = False
         Me.txt顧客販売単価3.NnsExitCheck = True
         Me.txt顧客販売単価3.NnsFormat = "#,##0.00"
-        Me.txt顧客販売単価3.NnsMaxByte = F検索
-        Me.txt顧客販売単価3.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt顧客販売単価3.NnsMaxByte = 11
+        Me.txt顧客販売単価3.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt顧客販売単価3.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt顧客販売単価3.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.半角のみ
         Me.txt顧客販売単価3.NnsMsg = "入力は 0-999999999.99 です。"
@@ -462,8 +462,8 @@ Partial Class FrmH1210SA
         Me.txt顧客販売単価2.NnsErrValue = False
         Me.txt顧客販売単価2.NnsExitCheck = True
         Me.txt顧客販売単価2.NnsFormat = "#,##0.00"
-        Me.txt顧客販売単価2.NnsMaxByte = F検索
-        Me.txt顧客販売単価2.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt顧客販売単価2.NnsMaxByte = 11
+        Me.txt顧客販売単価2.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt顧客販売単価2.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt顧客販売単価2.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.半角のみ
         Me.txt顧客販売単価2.NnsMsg = "入力は 0-999999999.99 です。"
@@ -491,8 +491,8 @@ Partial Class FrmH1210SA
         Me.txt顧客販売単価1.NnsErrValue = False
         Me.txt顧客販売単価1.NnsExitCheck = True
         Me.txt顧客販売単価1.NnsFormat = "#,##0.00"
-        Me.txt顧客販売単価1.NnsMaxByte = F検索
-        Me.txt顧客販売単価1.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt顧客販売単価1.NnsMaxByte = 11
+        Me.txt顧客販売単価1.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt顧客販売単価1.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt顧客販売単価1.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.半角のみ
         Me.txt顧客販売単価1.NnsMsg = "入力は 0-999999999.99 です。"
@@ -670,7 +670,7 @@ Partial Class FrmH1210SA
         Me.lbl部門名その他.BackColor = System.Drawing.Color.Transparent
         Me.lbl部門名その他.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl部門名その他.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl部門名その他.Location = New System.Drawing.Point(477, F設定)
+        Me.lbl部門名その他.Location = New System.Drawing.Point(477, 16)
         Me.lbl部門名その他.Name = "lbl部門名その他"
         Me.lbl部門名その他.Size = New System.Drawing.Size(152, 22)
         Me.lbl部門名その他.TabIndex = 0
@@ -682,7 +682,7 @@ Partial Class FrmH1210SA
         Me.lbl商品名その他.BackColor = System.Drawing.Color.Transparent
         Me.lbl商品名その他.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl商品名その他.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl商品名その他.Location = New System.Drawing.Point(41, F設定)
+        Me.lbl商品名その他.Location = New System.Drawing.Point(41, 16)
         Me.lbl商品名その他.Name = "lbl商品名その他"
         Me.lbl商品名その他.Size = New System.Drawing.Size(152, 22)
         Me.lbl商品名その他.TabIndex = 0

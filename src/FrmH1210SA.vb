@@ -3,18 +3,6 @@ Option Explicit On
 Partial Public Class FrmH1210SA
     Inherits System.Windows.Forms.Form
 
-    'ファンクションキー番号
-    Private Const F店舗 As Integer = 10
-    Private Const F検索 As Integer = 11
-    Private Const F実行 As Integer = 12
-    Private Const F担当 As Integer = 13
-    Private Const F明細変更 As Integer = 14
-    Private Const F設定 As Integer = 16
-    Private Const F店ｺﾋﾟｰ As Integer = 19
-    Private Const F店削除 As Integer = 20
-    Private Const F変更履歴 As Integer = 22
-    Private Const F商品参照 As Integer = 23
-
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart3()
         '
@@ -80,8 +68,8 @@ Partial Public Class FrmH1210SA
         Me.txt税抜原価1_1.NnsErrValue = False
         Me.txt税抜原価1_1.NnsExitCheck = True
         Me.txt税抜原価1_1.NnsFormat = "#,##0.00"
-        Me.txt税抜原価1_1.NnsMaxByte = F検索
-        Me.txt税抜原価1_1.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt税抜原価1_1.NnsMaxByte = 11
+        Me.txt税抜原価1_1.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt税抜原価1_1.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt税抜原価1_1.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.入力専用
         Me.txt税抜原価1_1.NnsMsg = "入力は 0-999999999.99 です。"
@@ -110,8 +98,8 @@ Partial Public Class FrmH1210SA
         Me.txt税込原価1_1.NnsErrValue = False
         Me.txt税込原価1_1.NnsExitCheck = True
         Me.txt税込原価1_1.NnsFormat = "#,##0.00"
-        Me.txt税込原価1_1.NnsMaxByte = F検索
-        Me.txt税込原価1_1.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt税込原価1_1.NnsMaxByte = 11
+        Me.txt税込原価1_1.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt税込原価1_1.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt税込原価1_1.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.入力専用
         Me.txt税込原価1_1.NnsMsg = "入力は 0-999999999.99 です。"
@@ -274,7 +262,7 @@ Partial Public Class FrmH1210SA
         Me.txt税込売価1_1.HideSelection = False
         Me.txt税込売価1_1.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt税込売価1_1.Location = New System.Drawing.Point(361, 88)
-        Me.txt税込売価1_1.MaxLength = F検索
+        Me.txt税込売価1_1.MaxLength = 11
         Me.txt税込売価1_1.Name = "txt税込売価1_1"
         Me.txt税込売価1_1.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.数字のみ
         Me.txt税込売価1_1.NnsDecimal = 0
@@ -428,7 +416,7 @@ Partial Public Class FrmH1210SA
         Me.txt税込売価1_2.HideSelection = False
         Me.txt税込売価1_2.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt税込売価1_2.Location = New System.Drawing.Point(361, 110)
-        Me.txt税込売価1_2.MaxLength = F検索
+        Me.txt税込売価1_2.MaxLength = 11
         Me.txt税込売価1_2.Name = "txt税込売価1_2"
         Me.txt税込売価1_2.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.数字のみ
         Me.txt税込売価1_2.NnsDecimal = 0
@@ -649,8 +637,8 @@ Partial Public Class FrmH1210SA
         Me.txt期日指定売価S.NnsErrValue = False
         Me.txt期日指定売価S.NnsExitCheck = True
         Me.txt期日指定売価S.NnsFormat = "#,##0.00"
-        Me.txt期日指定売価S.NnsMaxByte = F検索
-        Me.txt期日指定売価S.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt期日指定売価S.NnsMaxByte = 11
+        Me.txt期日指定売価S.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt期日指定売価S.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt期日指定売価S.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.入力専用
         Me.txt期日指定売価S.NnsMsg = "入力は 0-999999999.99 です。"
@@ -691,8 +679,8 @@ Partial Public Class FrmH1210SA
         Me.txt期日指定売価.NnsErrValue = False
         Me.txt期日指定売価.NnsExitCheck = True
         Me.txt期日指定売価.NnsFormat = "#,##0.00"
-        Me.txt期日指定売価.NnsMaxByte = F検索
-        Me.txt期日指定売価.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt期日指定売価.NnsMaxByte = 11
+        Me.txt期日指定売価.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt期日指定売価.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt期日指定売価.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.入力専用
         Me.txt期日指定売価.NnsMsg = "入力は 0-999999999.99 です。"
@@ -733,8 +721,8 @@ Partial Public Class FrmH1210SA
         Me.txt予約売価S.NnsErrValue = False
         Me.txt予約売価S.NnsExitCheck = True
         Me.txt予約売価S.NnsFormat = "#,##0.00"
-        Me.txt予約売価S.NnsMaxByte = F検索
-        Me.txt予約売価S.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt予約売価S.NnsMaxByte = 11
+        Me.txt予約売価S.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt予約売価S.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt予約売価S.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.入力専用
         Me.txt予約売価S.NnsMsg = "入力は 0-999999999.99 です。"
@@ -775,8 +763,8 @@ Partial Public Class FrmH1210SA
         Me.txt予約売価.NnsErrValue = False
         Me.txt予約売価.NnsExitCheck = True
         Me.txt予約売価.NnsFormat = "#,##0.00"
-        Me.txt予約売価.NnsMaxByte = F検索
-        Me.txt予約売価.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt予約売価.NnsMaxByte = 11
+        Me.txt予約売価.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
 
     End Sub
 

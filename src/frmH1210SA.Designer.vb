@@ -574,7 +574,7 @@ Partial Class FrmH1210SA
         Me.PnlMulti_0.Controls.Add(Me.lbl仕入単品CD_0)
         Me.PnlMulti_0.Controls.Add(Me.lbl仕入先名_0)
         Me.PnlMulti_0.Controls.Add(Me.Label6)
-        Me.PnlMulti_0.Location = New System.Drawing.Point(492, F検索)
+        Me.PnlMulti_0.Location = New System.Drawing.Point(492, 11)
         Me.PnlMulti_0.Name = "PnlMulti_0"
         Me.PnlMulti_0.Size = New System.Drawing.Size(985, 121)
         Me.PnlMulti_0.TabIndex = 148
@@ -594,8 +594,8 @@ Partial Class FrmH1210SA
         Me.txt税抜特原価_0.NnsErrValue = False
         Me.txt税抜特原価_0.NnsExitCheck = True
         Me.txt税抜特原価_0.NnsFormat = "#,##0.00"
-        Me.txt税抜特原価_0.NnsMaxByte = F検索
-        Me.txt税抜特原価_0.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt税抜特原価_0.NnsMaxByte = 11
+        Me.txt税抜特原価_0.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt税抜特原価_0.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt税抜特原価_0.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.半角英数
         Me.txt税抜特原価_0.NnsMsg = "入力は 0-999999999.99 です。"
@@ -623,8 +623,8 @@ Partial Class FrmH1210SA
         Me.txt税込特原価_0.NnsErrValue = False
         Me.txt税込特原価_0.NnsExitCheck = True
         Me.txt税込特原価_0.NnsFormat = "#,##0.00"
-        Me.txt税込特原価_0.NnsMaxByte = F検索
-        Me.txt税込特原価_0.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt税込特原価_0.NnsMaxByte = 11
+        Me.txt税込特原価_0.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt税込特原価_0.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt税込特原価_0.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.半角英数
         Me.txt税込特原価_0.NnsMsg = "入力は 0-999999999.99 です。"
@@ -710,8 +710,8 @@ Partial Class FrmH1210SA
         Me.txt税抜原単価3_0.NnsErrValue = False
         Me.txt税抜原単価3_0.NnsExitCheck = True
         Me.txt税抜原単価3_0.NnsFormat = "#,##0.00"
-        Me.txt税抜原単価3_0.NnsMaxByte = F検索
-        Me.txt税抜原単価3_0.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt税抜原単価3_0.NnsMaxByte = 11
+        Me.txt税抜原単価3_0.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt税抜原単価3_0.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt税抜原単価3_0.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.半角英数
         Me.txt税抜原単価3_0.NnsMsg = "入力は 0-999999999.99 です。"
@@ -739,8 +739,8 @@ Partial Class FrmH1210SA
         Me.txt税抜原単価2_0.NnsErrValue = False
         Me.txt税抜原単価2_0.NnsExitCheck = True
         Me.txt税抜原単価2_0.NnsFormat = "#,##0.00"
-        Me.txt税抜原単価2_0.NnsMaxByte = F検索
-        Me.txt税抜原単価2_0.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt税抜原単価2_0.NnsMaxByte = 11
+        Me.txt税抜原単価2_0.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt税抜原単価2_0.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt税抜原単価2_0.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.半角英数
         Me.txt税抜原単価2_0.NnsMsg = "入力は 0-999999999.99 です。"
@@ -768,8 +768,8 @@ Partial Class FrmH1210SA
         Me.txt税込原単価3_0.NnsErrValue = False
         Me.txt税込原単価3_0.NnsExitCheck = True
         Me.txt税込原単価3_0.NnsFormat = "#,##0.00"
-        Me.txt税込原単価3_0.NnsMaxByte = F検索
-        Me.txt税込原単価3_0.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt税込原単価3_0.NnsMaxByte = 11
+        Me.txt税込原単価3_0.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt税込原単価3_0.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt税込原単価3_0.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.半角英数
         Me.txt税込原単価3_0.NnsMsg = "入力は 0-999999999.99 です。"
@@ -797,8 +797,8 @@ Partial Class FrmH1210SA
         Me.txt税込原単価2_0.NnsErrValue = False
         Me.txt税込原単価2_0.NnsExitCheck = True
         Me.txt税込原単価2_0.NnsFormat = "#,##0.00"
-        Me.txt税込原単価2_0.NnsMaxByte = F検索
-        Me.txt税込原単価2_0.NnsMaxValue = New Decimal(New Integer() {1215752191, F商品参照, 0, 131072})
+        Me.txt税込原単価2_0.NnsMaxByte = 11
+        Me.txt税込原単価2_0.NnsMaxValue = New Decimal(New Integer() {1215752191, 23, 0, 131072})
         Me.txt税込原単価2_0.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.txt税込原単価2_0.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.半角英数
         Me.txt税込原単価2_0.NnsMsg = "入力は 0-999999999.99 です。"

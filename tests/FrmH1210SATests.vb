@@ -50,7 +50,7 @@ Public Class FrmH1210SATests
     End Sub
 
     <Fact>
-    Public Sub メインの入力順と金額欄の範囲はファンクションキー番号どおり()
+    Public Sub メインの入力順と金額欄の範囲は画面定義どおり()
         Using frm As New H1210SA.FrmH1210SA()
             Dim names = {"txtサブ商品", "txt商品名", "txtカナ", "txtクラス", "txt部門", "txtメーカー", "txt定価",
                          "txt税区分売上", "txt税区分仕入", "txt委託区分", "txtセット物区分", "txtミックスマッチ", "txt棚番号"}
