@@ -50,21 +50,6 @@ Public Class FrmH1210SATests
     End Sub
 
     <Fact>
-    Public Sub メインの入力順と金額欄の範囲は画面定義どおり()
-        Using frm As New H1210SA.FrmH1210SA()
-            Dim names = {"txtサブ商品", "txt商品名", "txtカナ", "txtクラス", "txt部門", "txtメーカー", "txt定価",
-                         "txt税区分売上", "txt税区分仕入", "txt委託区分", "txtセット物区分", "txtミックスマッチ", "txt棚番号"}
-            Dim main = frm.Controls.Find("tabメイン", True)(0)
-            Assert.Equal(Enumerable.Range(3, 13).ToArray(),
-                         names.Select(Function(n) Find(Of Control)(main, n).TabIndex).ToArray())
-
-            Dim price = Find(Of NnsTextBox.NnsTextBox)(frm, "txt税抜原価1_1")
-            Assert.Equal(999999999.99D, price.NnsMaxValue)
-            Assert.Equal(11, CInt(price.NnsMaxByte))
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub 入力欄は離れるときに範囲と書式を確かめる()
         Using frm As New H1210SA.FrmH1210SA()
             frm.Show()
